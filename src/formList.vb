@@ -30,14 +30,15 @@ Public Class formList
         ' so "Juknis CS-01-02/V/2025" looks for "Juknis CS-01-02%V%2025.pdf". Trailing spaces in
         ' some node texts are kept in the name.
         Dim sanitizedName As String = ReplaceInvalidFileChars(selectedItem)
-        Dim filePath As String = $"\\10.20.1.12\Modul SOP\{sanitizedName}.pdf"
+        Dim sharePath As String = ConfigurationManager.AppSettings("SopShare")
+        Dim filePath As String = $"{sharePath}\{sanitizedName}.pdf"
 
         Dim credential As New NetCredential With {
             .UserName = "sop_reader",
             .Password = "<PASSWORD>"
         }
         Try
-            Using New NetworkConnection("\\10.20.1.12\Modul SOP", credential)
+            Using New NetworkConnection(sharePath, credential)
                 ' Group nodes go through the same lookup; if no file matches, nothing is shown and
                 ' no message appears.
                 If File.Exists(filePath) Then
