@@ -17,17 +17,11 @@ Public Class SOPAppsTests
 
     Private Const Sample As String = "Juknis CS-01-02%V%2025.pdf"
 
-    ' Points the SopShare setting at the test's share: a folder beside the tests with the sample PDF.
+    ' The tests' build points the SopShare setting at a folder beside them: put the sample PDF there.
     Private Shared Function ShareWithSample() As String
-        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "share")
+        Dim folder As String = ConfigurationManager.AppSettings("SopShare")
         Directory.CreateDirectory(folder)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "Modul SOP", Sample), Path.Combine(folder, Sample), True)
-        Dim map As New ExeConfigurationFileMap With {.ExeConfigFilename = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile}
-        Dim config As Configuration = ConfigurationManager.OpenMappedExeConfiguration(map, ConfigurationUserLevel.None)
-        config.AppSettings.Settings.Remove("SopShare")
-        config.AppSettings.Settings.Add("SopShare", folder)
-        config.Save()
-        ConfigurationManager.RefreshSection("appSettings")
         Return folder
     End Function
 
