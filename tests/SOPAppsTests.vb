@@ -92,7 +92,7 @@ Public Class SOPAppsTests
         Dim preview As New previewPdf With {.Tag = Path.Combine(ShareWithSample(), Sample)}
         preview.Show()
         Dim buttons As List(Of Button) = Find(Of Button)(preview).ToList()
-        Dim renderer = CType(Find(Of PdfViewer)(preview).Single().Renderer, PanningZoomingScrollControl)
+        Dim renderer As PanningZoomingScrollControl = Find(Of PdfViewer)(preview).Single().Renderer
 
         For i As Integer = 1 To 25
             buttons.Single(Function(b) b.Text = "+ Zoom In").PerformClick()

@@ -77,7 +77,7 @@ Public Class PanningZoomingScrollControl
     End Property
 
     ' Each page's place, before scrolling: one under another, fitted to the width and zoomed.
-    Friend Function PageBounds() As List(Of Rectangle)
+    Private Function PageBounds() As List(Of Rectangle)
         Dim bounds As New List(Of Rectangle)
         If _document Is Nothing Then Return bounds
         Dim fitWidth As Integer = Math.Max(1, Width - SystemInformation.VerticalScrollBarWidth - 2 * PageGap)
