@@ -65,7 +65,7 @@ Partial Class formList
         Dim TreeNode40 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Penempatan Deposito Berjangka - PDT-01/V/2025", New System.Windows.Forms.TreeNode() {TreeNode38, TreeNode39})
         Dim TreeNode41 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Juknis PDT-02-01/V/2025")
         Dim TreeNode42 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Konfirmasi Deposito Jatuh Tempo - PDT-02/V/2025", New System.Windows.Forms.TreeNode() {TreeNode41})
-        Dim TreeNode43 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Juknis PDT-01-02/V/2025")
+        Dim TreeNode43 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Juknis PDT-03-01/V/2025")
         Dim TreeNode44 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Pencairan Deposito Berjangka - PDT-03/V/2025", New System.Windows.Forms.TreeNode() {TreeNode43})
         Dim TreeNode45 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Juknis PDT-05-01/V/2025")
         Dim TreeNode46 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Juknis PDT-05-02/V/2025")
@@ -214,7 +214,8 @@ Partial Class formList
         TreeNode20.Name = "Node50"
         TreeNode20.NodeFont = New System.Drawing.Font("Segoe UI", 9.75!)
         TreeNode20.Text = "Aktivitas Setoran Tunai - TL-01/V/2025"
-        TreeNode21.Name = "Segoe UI Semilight; 9,75pt"
+        TreeNode21.Name = "Node54"
+        TreeNode21.NodeFont = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
         TreeNode21.Text = "Juknis TL-02-01/V/2025"
         TreeNode22.Name = "Node55"
         TreeNode22.NodeFont = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
@@ -281,7 +282,7 @@ Partial Class formList
         TreeNode42.Text = "Konfirmasi Deposito Jatuh Tempo - PDT-02/V/2025"
         TreeNode43.Name = "Node16"
         TreeNode43.NodeFont = New System.Drawing.Font("Segoe UI Semilight", 9.75!)
-        TreeNode43.Text = "Juknis PDT-01-02/V/2025"
+        TreeNode43.Text = "Juknis PDT-03-01/V/2025"
         TreeNode44.Name = "Node10"
         TreeNode44.NodeFont = New System.Drawing.Font("Segoe UI", 9.75!)
         TreeNode44.Text = "Pencairan Deposito Berjangka - PDT-03/V/2025"

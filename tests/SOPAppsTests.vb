@@ -69,6 +69,8 @@ Public Class SOPAppsTests
         Assert.True(list.TreeView1.Nodes(0).IsExpanded)
         Assert.Equal("Modul Web Scoring", list.TreeView1.Nodes(1).Text)
         Assert.False(list.TreeView1.Nodes(1).IsExpanded)
+        Dim pdt03 As TreeNode = AllNodes(list.TreeView1.Nodes).Single(Function(n) n.Text = "Pencairan Deposito Berjangka - PDT-03/V/2025")
+        Assert.Equal("Juknis PDT-03-01/V/2025", pdt03.Nodes(0).Text)
     End Sub
 
     <Fact>
