@@ -9,6 +9,8 @@ Partial Class previewPdf
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The viewer does not own the document it shows
+            If disposing Then pdfViewer?.Document?.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -53,7 +53,7 @@ Public Class previewPdf
             .ShowBookmarks = False
         }
         Me.Controls.Add(pdfViewer)
-        Me.Controls.SetChildIndex(pdfViewer, 1)
+        Me.Controls.SetChildIndex(pdfViewer, 0)
 
         ' Tag must hold the PDF path before the form loads, and a Tag of Nothing throws here.
         Dim pdfPath As String = Me.Tag.ToString()

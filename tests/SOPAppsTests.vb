@@ -87,6 +87,8 @@ Public Class SOPAppsTests
         Dim viewer As PdfViewer = Find(Of PdfViewer)(preview).Single()
         Assert.NotNull(viewer.Document)
         Assert.Equal(PdfViewerZoomMode.FitWidth, viewer.ZoomMode)
+        ' The viewer starts below the zoom buttons' panel, not under it.
+        Assert.Equal(Find(Of Button)(preview).First().Parent.Bottom, viewer.Top)
     End Sub
 
     <Fact>

@@ -34,11 +34,6 @@ Public Class PdfViewer
             Renderer.Document = value
         End Set
     End Property
-
-    Protected Overrides Sub Dispose(disposing As Boolean)
-        If disposing AndAlso Document IsNot Nothing Then Document.Dispose()
-        MyBase.Dispose(disposing)
-    End Sub
 End Class
 
 Public Class PanningZoomingScrollControl
