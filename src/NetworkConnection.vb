@@ -37,7 +37,7 @@ Public Class NetworkConnection
     End Function
 
     ' Constructor untuk membuat koneksi jaringan dengan data kredensial
-    Public Sub New(ByVal networkName As String, ByVal credentials As NetCredential)
+    Public Sub New(ByVal networkName As String, ByVal credentials As NetworkCredential)
         Me._networkName = networkName
 
         ' With no local name set, no drive letter is mapped, and the share is reached by its
@@ -60,9 +60,4 @@ Public Class NetworkConnection
         ' Force is True, so it disconnects even while files on the share are open.
         WNetCancelConnection2(Me._networkName, 0, True)
     End Sub
-End Class
-
-Public Class NetCredential
-    Property UserName As String
-    Property Password As String
 End Class

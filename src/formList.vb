@@ -33,7 +33,7 @@ Public Class formList
         Dim sharePath As String = ConfigurationManager.AppSettings("SopShare")
         Dim filePath As String = $"{sharePath}\{sanitizedName}.pdf"
 
-        Dim credential As New NetCredential With {
+        Dim credential As New NetworkCredential With {
             .UserName = "sop_reader",
             .Password = "<PASSWORD>"
         }

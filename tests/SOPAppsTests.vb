@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports System.Configuration
 Imports System.Drawing
 Imports System.IO
+Imports System.Net
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.ApplicationServices
@@ -127,7 +128,7 @@ Public Class SOPAppsTests
     Public Sub NetworkConnection_ToMissingShare_ThrowsBadNetName()
         Dim missing As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
-        Dim ex = Assert.Throws(Of Win32Exception)(Sub() Call New NetworkConnection(missing, New NetCredential()).Dispose())
+        Dim ex = Assert.Throws(Of Win32Exception)(Sub() Call New NetworkConnection(missing, New NetworkCredential()).Dispose())
         Assert.Equal(67, ex.NativeErrorCode)
     End Sub
 End Class
