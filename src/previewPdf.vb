@@ -72,7 +72,7 @@ Public Class previewPdf
         ' Repeated 0.1 additions are inexact in Double, so the clamp pins the value to exactly
         ' 3.0.
         If zoomLevel > 3.0 Then zoomLevel = 3.0 ' Batas zoom maksimal
-        DirectCast(pdfViewer.Renderer, PanningZoomingScrollControl).Zoom = zoomLevel
+        pdfViewer.Renderer.Zoom = zoomLevel
 
     End Sub
 
@@ -80,7 +80,7 @@ Public Class previewPdf
     Private Sub ZoomOut(sender As Object, e As EventArgs)
         zoomLevel -= 0.1
         If zoomLevel < 0.5 Then zoomLevel = 0.5 ' Batas zoom minimal
-        DirectCast(pdfViewer.Renderer, PanningZoomingScrollControl).Zoom = zoomLevel
+        pdfViewer.Renderer.Zoom = zoomLevel
 
     End Sub
 End Class
