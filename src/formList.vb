@@ -55,7 +55,6 @@ Public Class formList
                         previewX = 0 ' jaga agar tidak keluar layar
                     End If
 
-                    Dim previewY As Integer = form.Top
                     form.Location = New Point(previewX, form.Location.Y)
 
                     form.Show()
