@@ -47,7 +47,7 @@ Public Class formList
 
                     form.StartPosition = FormStartPosition.Manual
 
-                    ' Hitung posisi kiri formPreview agar berada di sebelah kiri form listModulSop
+                    ' Hitung posisi kiri previewPdf agar berada di sebelah kiri formList
                     Dim previewX As Integer = Me.Left - form.Width - 5
                     ' Keeps the preview left of the panel with a 5 px gap, clamped so it never
                     ' starts past the screen's left edge.
@@ -75,8 +75,8 @@ Public Class formList
     End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim x As New Form1
-        x.Show()
+        Dim collapsed As New Form1
+        collapsed.Show()
         Me.Hide()
     End Sub
 
